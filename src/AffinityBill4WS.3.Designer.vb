@@ -1,0 +1,4 @@
+Partial Class AffinityBill4WS
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
