@@ -184,7 +184,7 @@ Public Class Affinity
                 XELDetail = New XmlDocument
                 XELDetail.LoadXml(BillcopyDetail)
             Else
-                Throw New ApplicationException(BillcopyHeader & " - ssp_BillCopyDetail4Print")
+                Throw New ApplicationException(BillcopyDetail & " - ssp_BillCopyDetail4Print")
             End If
             ErrorCheck = "8"
             Dim XELStore As XmlDocument
@@ -196,7 +196,7 @@ Public Class Affinity
                     XELStore.LoadXml(storedet)
                 Else
                     'Something is wrong 
-                    Throw New ApplicationException(BillcopyHeader & " - ssp_GetStoreDetails4PrintOut")
+                    Throw New ApplicationException(storedet & " - ssp_GetStoreDetails4PrintOut")
                 End If
             End If
             ErrorCheck = "12"
@@ -223,7 +223,7 @@ Public Class Affinity
                         XELcustomer.LoadXml(cd1)
                     Else
                         'Something is wrong 
-                        Throw New ApplicationException(BillcopyHeader & " - ssp_GetCustomerDetails4PrintOut")
+                        Throw New ApplicationException(cd1 & " - ssp_GetCustomerDetails4PrintOut")
                     End If
                     xelcdet = XELcustomer.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
                 End If
