@@ -155,7 +155,7 @@ Public Class Affinity
             Dim APPTaxAmount As Decimal = 0.0
             Dim GrandTotal As Decimal = 0.0
             Dim Grandtax As Decimal = 0.0
-            Dim Quantity As Integer = 0
+            Dim Quantity As Decimal = 0.0
             Dim discamt As Double = 0.0
             Dim mrp As Double = 0.0
             Dim disp As Double = 0.0
@@ -258,8 +258,6 @@ Public Class Affinity
             For Each NodeElement As Object In nodelst
                 Grandtax += Val(NodeElement.Attributes("TaxAmount").value)
                 GrandTotal += Val(NodeElement.Attributes("TransactionAmount").value)
-                ' Quantity is an Integer, so each line's value is rounded on adding. For example,
-                ' 0 + 0.5 stays 0 and 2 + 1.5 gives 4.
                 Quantity += Val(NodeElement.Attributes("Quantity").value)
                 discamt += Val(NodeElement.Attributes("PDiscountAmt").value)
                 mrp += Val(NodeElement.Attributes("MRP").value)
@@ -458,7 +456,7 @@ Public Class Affinity
             ' Despatch mode and destination are optional extras. Any failure in this block is
             ' swallowed, so the invoice still prints without them.
             Try
-                T = New DCHeaderOtherInfo("StoreCode = " & StoreCode & " AND BillSeries='" & Replace(Print_TransactionSeries, "'", "''") & "' AND BillDate='" & Print_TransactionDate & "' AND BillNumber='" & Print_TransactionNumber & "' ", Con)
+                T = New DCHeaderOtherInfo("StoreCode = " & StoreCode & " AND BillSeries='" & Replace(Print_TransactionSeries, "'", "''") & "' AND BillDate='" & Format(Print_TransactionDate, "yyyy-MM-dd") & "' AND BillNumber='" & Print_TransactionNumber & "' ", Con)
 
                 ErrorCheck = "49"
 
@@ -652,7 +650,6 @@ Public Class Affinity
                         tc.Text = Format(drn.Item("TaxAmount"), PrecisionText)
                         tc.TextAlignment = TextAlignment.BottomRight
                         tc.Borders = BorderSide.All
-                        tc.Borders = BorderSide.Bottom
                         trp.Cells.Add(tc)
                         XRReportClass.TableDes.Rows.Add(trp)
                     Next
