@@ -112,7 +112,7 @@ Public Class Affinity
     Private ParentFolderName As String
     Private PrecisionText As String
     Private ParamTable As Hashtable
-    Private T As Fennoren.Shopaid.Data4Sql.DCHeaderOtherInfo
+    Private DespatchInfo As Fennoren.Shopaid.Data4Sql.DCHeaderOtherInfo
     Private ErrorCheck As String
     Private testprint As String = ""
     Private teststorecode As Integer
@@ -188,7 +188,7 @@ Public Class Affinity
             End If
             ErrorCheck = "8"
             Dim XELStore As XmlDocument
-            Dim xelCST As XmlNode
+            Dim xelStoreDet As XmlNode
             If Not StoreCode = 0 Then
                 Dim storedet As String = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
                 If storedet.Contains("<StoreDetails>") Then
@@ -201,7 +201,7 @@ Public Class Affinity
             End If
             ErrorCheck = "12"
             ErrorCheck = "9"
-            xelCST = XELStore.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+            xelStoreDet = XELStore.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             ErrorCheck = "10"
             Dim CustomerCode As String
             Dim XELcustomer As XmlDocument
@@ -217,13 +217,13 @@ Public Class Affinity
                 ' The string is compared with 0 numerically, so a code of "0" means no customer
                 ' and no lookup.
                 If CustomerCode <> "" And CustomerCode <> 0 And Not CustomerCode Is Nothing Then
-                    Dim cd1 As String = Helper.GetResult4StoredProcedure("ssp_GetCustomerDetails4PrintOut", CustomerCode)
-                    If cd1.Contains("<CustomerDetails>") Then
+                    Dim custdet As String = Helper.GetResult4StoredProcedure("ssp_GetCustomerDetails4PrintOut", CustomerCode)
+                    If custdet.Contains("<CustomerDetails>") Then
                         XELcustomer = New XmlDocument
-                        XELcustomer.LoadXml(cd1)
+                        XELcustomer.LoadXml(custdet)
                     Else
                         'Something is wrong 
-                        Throw New ApplicationException(cd1 & " - ssp_GetCustomerDetails4PrintOut")
+                        Throw New ApplicationException(custdet & " - ssp_GetCustomerDetails4PrintOut")
                     End If
                     xelcdet = XELcustomer.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
                 End If
@@ -276,7 +276,7 @@ Public Class Affinity
             Dim billformat As OptionParameter = New OptionParameter("ParameterKey = '" & "BillFormat" & "'", Con)
             '------------------------------------------------------------------------------------
             ErrorCheck = "19"
-            Dim uc As NumberSeries = New NumberSeries("SeriesName = '" & Replace(Print_TransactionSeries, "'", "''") & "'", Con)
+            Dim billseries As NumberSeries = New NumberSeries("SeriesName = '" & Replace(Print_TransactionSeries, "'", "''") & "'", Con)
             ErrorCheck = "20"
             ' TransId "2" marks a sales return and switches the title and captions. The attribute
             ' must exist, or the step fails.
@@ -293,65 +293,65 @@ Public Class Affinity
             Dim xelnl As XmlNode
             ' The brand name falls back to the store name when it is absent or blank. The footer
             ' store name at the end uses the same rule.
-            If xelCST.Attributes("StoreBrandName") Is Nothing OrElse Trim(xelCST.Attributes("StoreBrandName").Value) = "" Then
-                XRReportClass.lblStoreBrandName.Text = xelCST.Attributes("StoreName").Value
+            If xelStoreDet.Attributes("StoreBrandName") Is Nothing OrElse Trim(xelStoreDet.Attributes("StoreBrandName").Value) = "" Then
+                XRReportClass.lblStoreBrandName.Text = xelStoreDet.Attributes("StoreName").Value
             Else
-                XRReportClass.lblStoreBrandName.Text = xelCST.Attributes("StoreBrandName").Value
+                XRReportClass.lblStoreBrandName.Text = xelStoreDet.Attributes("StoreBrandName").Value
             End If
             ErrorCheck = "21"
             ErrorCheck = "22"
 
-            If xelCST.Attributes("Address1") Is Nothing OrElse Trim(xelCST.Attributes("Address1").Value) = "" Then
+            If xelStoreDet.Attributes("Address1") Is Nothing OrElse Trim(xelStoreDet.Attributes("Address1").Value) = "" Then
             Else
                 ' Address1 assigns the label, and the later parts append to it, so this step must
                 ' stay first. Each part is added only when it is non-blank. The separators are
                 ' fixed and do not depend on which parts follow.
-                XRReportClass.lblStoreAddress.Text = xelCST.Attributes("Address1").Value & ", "
+                XRReportClass.lblStoreAddress.Text = xelStoreDet.Attributes("Address1").Value & ", "
             End If
             ErrorCheck = "23"
-            If xelCST.Attributes("Address2") Is Nothing OrElse Trim(xelCST.Attributes("Address2").Value) = "" Then
+            If xelStoreDet.Attributes("Address2") Is Nothing OrElse Trim(xelStoreDet.Attributes("Address2").Value) = "" Then
             Else
-                XRReportClass.lblStoreAddress.Text += xelCST.Attributes("Address2").Value & vbCrLf
+                XRReportClass.lblStoreAddress.Text += xelStoreDet.Attributes("Address2").Value & vbCrLf
             End If
             ErrorCheck = "24"
-            If xelCST.Attributes("Address3") Is Nothing OrElse Trim(xelCST.Attributes("Address3").Value) = "" Then
+            If xelStoreDet.Attributes("Address3") Is Nothing OrElse Trim(xelStoreDet.Attributes("Address3").Value) = "" Then
             Else
-                XRReportClass.lblStoreAddress.Text += xelCST.Attributes("Address3").Value & ", "
+                XRReportClass.lblStoreAddress.Text += xelStoreDet.Attributes("Address3").Value & ", "
             End If
             ErrorCheck = "25"
-            If xelCST.Attributes("CityName") Is Nothing OrElse Trim(xelCST.Attributes("CityName").Value) = "" Then
+            If xelStoreDet.Attributes("CityName") Is Nothing OrElse Trim(xelStoreDet.Attributes("CityName").Value) = "" Then
             Else
-                XRReportClass.lblStoreAddress.Text += xelCST.Attributes("CityName").Value
+                XRReportClass.lblStoreAddress.Text += xelStoreDet.Attributes("CityName").Value
             End If
             ErrorCheck = "26"
-            If xelCST.Attributes("Pincode") Is Nothing OrElse Trim(xelCST.Attributes("Pincode").Value) = "" Then
+            If xelStoreDet.Attributes("Pincode") Is Nothing OrElse Trim(xelStoreDet.Attributes("Pincode").Value) = "" Then
             Else
-                XRReportClass.lblStoreAddress.Text += " - " & xelCST.Attributes("Pincode").Value & vbCrLf
+                XRReportClass.lblStoreAddress.Text += " - " & xelStoreDet.Attributes("Pincode").Value & vbCrLf
             End If
             ErrorCheck = "27"
-            If xelCST.Attributes("LandLine") Is Nothing OrElse Trim(xelCST.Attributes("LandLine").Value) = "" Then
+            If xelStoreDet.Attributes("LandLine") Is Nothing OrElse Trim(xelStoreDet.Attributes("LandLine").Value) = "" Then
             Else
-                XRReportClass.lblStoreAddress.Text += "Phone : " & xelCST.Attributes("LandLine").Value
+                XRReportClass.lblStoreAddress.Text += "Phone : " & xelStoreDet.Attributes("LandLine").Value
             End If
             ErrorCheck = "28"
-            If xelCST.Attributes("Fax") Is Nothing OrElse Trim(xelCST.Attributes("Fax").Value) = "" Then
+            If xelStoreDet.Attributes("Fax") Is Nothing OrElse Trim(xelStoreDet.Attributes("Fax").Value) = "" Then
             Else
-                XRReportClass.lblStoreAddress.Text += "  Fax : " & xelCST.Attributes("Fax").Value & vbCrLf
+                XRReportClass.lblStoreAddress.Text += "  Fax : " & xelStoreDet.Attributes("Fax").Value & vbCrLf
             End If
             ErrorCheck = "29"
-            If xelCST.Attributes("Email") Is Nothing OrElse Trim(xelCST.Attributes("Email").Value) = "" Then
+            If xelStoreDet.Attributes("Email") Is Nothing OrElse Trim(xelStoreDet.Attributes("Email").Value) = "" Then
             Else
-                XRReportClass.lblStoreAddress.Text += "EMail  :" & xelCST.Attributes("Email").Value
+                XRReportClass.lblStoreAddress.Text += "EMail  :" & xelStoreDet.Attributes("Email").Value
             End If
             ErrorCheck = "30"
-            If xelCST.Attributes("TINNumber") Is Nothing OrElse Trim(xelCST.Attributes("TINNumber").Value) = "" Then
+            If xelStoreDet.Attributes("TINNumber") Is Nothing OrElse Trim(xelStoreDet.Attributes("TINNumber").Value) = "" Then
             Else
-                XRReportClass.Lblcst.Text = "TIN Number: " & xelCST.Attributes("TINNumber").Value & vbCrLf
+                XRReportClass.Lblcst.Text = "TIN Number: " & xelStoreDet.Attributes("TINNumber").Value & vbCrLf
             End If
             ErrorCheck = "31"
-            If xelCST.Attributes("CSTNumber") Is Nothing OrElse Trim(xelCST.Attributes("CSTNumber").Value) = "" Then
+            If xelStoreDet.Attributes("CSTNumber") Is Nothing OrElse Trim(xelStoreDet.Attributes("CSTNumber").Value) = "" Then
             Else
-                XRReportClass.Lblcst.Text += "CST Number: " & xelCST.Attributes("CSTNumber").Value & vbCrLf
+                XRReportClass.Lblcst.Text += "CST Number: " & xelStoreDet.Attributes("CSTNumber").Value & vbCrLf
             End If
             XRReportClass.Lblcst.Text += "PAN Number: "
             '*************************************************************************************************************
@@ -456,7 +456,7 @@ Public Class Affinity
             ' Despatch mode and destination are optional extras. Any failure in this block is
             ' swallowed, so the invoice still prints without them.
             Try
-                T = New DCHeaderOtherInfo("StoreCode = " & StoreCode & " AND BillSeries='" & Replace(Print_TransactionSeries, "'", "''") & "' AND BillDate='" & Format(Print_TransactionDate, "yyyy-MM-dd") & "' AND BillNumber='" & Print_TransactionNumber & "' ", Con)
+                DespatchInfo = New DCHeaderOtherInfo("StoreCode = " & StoreCode & " AND BillSeries='" & Replace(Print_TransactionSeries, "'", "''") & "' AND BillDate='" & Format(Print_TransactionDate, "yyyy-MM-dd") & "' AND BillNumber='" & Print_TransactionNumber & "' ", Con)
 
                 ErrorCheck = "49"
 
@@ -466,9 +466,9 @@ Public Class Affinity
 
                 ErrorCheck = "52"
                 ' A DocByCode of 0 means none, so no lookup is made.
-                If Not T.DocByCode = 0 Then
+                If Not DespatchInfo.DocByCode = 0 Then
                     Try
-                        Dim DocBy As DocBy = New DocBy("DocByCode=" & T.DocByCode, Con)
+                        Dim DocBy As DocBy = New DocBy("DocByCode=" & DespatchInfo.DocByCode, Con)
                         XRReportClass.CellDespatchThro.Text = DocBy.DocByName
                     Catch ex As DocByNotFoundException
                     Catch ex As Exception
@@ -477,10 +477,10 @@ Public Class Affinity
 
                 ErrorCheck = "53"
                 ' A Destination of 0 means none, so no lookup is made.
-                If Not T.Destination = 0 Then
+                If Not DespatchInfo.Destination = 0 Then
                     Try
-                        Dim A As Area = New Area("AreaCode=" & T.Destination, Con)
-                        XRReportClass.cellDestinations.Text = A.AreaName
+                        Dim Area As Area = New Area("AreaCode=" & DespatchInfo.Destination, Con)
+                        XRReportClass.cellDestinations.Text = Area.AreaName
                     Catch ex As AreaNotFoundException
                     Catch ex As Exception
                     End Try
@@ -575,15 +575,15 @@ Public Class Affinity
                 XRReportClass.CellDueDate.Text = XELBillHead.Attributes("DueDate").Value
             End If
 
-            If xelCST.Attributes("StoreBrandName") Is Nothing OrElse Trim(xelCST.Attributes("StoreBrandName").Value) = "" Then
-                XRReportClass.CellStorenameEnd.Text = xelCST.Attributes("StoreName").Value
+            If xelStoreDet.Attributes("StoreBrandName") Is Nothing OrElse Trim(xelStoreDet.Attributes("StoreBrandName").Value) = "" Then
+                XRReportClass.CellStorenameEnd.Text = xelStoreDet.Attributes("StoreName").Value
             Else
-                XRReportClass.CellStorenameEnd.Text = xelCST.Attributes("StoreBrandName").Value
+                XRReportClass.CellStorenameEnd.Text = xelStoreDet.Attributes("StoreBrandName").Value
             End If
 
             ' The store XML must carry a Precision attribute, or this step fails. PrecisionText
             ' formats only the appended tax rows.
-            PrecisionText = Helper.GetPrecision4FormatFnc(xelCST.Attributes("Precision").Value)
+            PrecisionText = Helper.GetPrecision4FormatFnc(xelStoreDet.Attributes("Precision").Value)
             ' The optional per-store footer is an RTF file named by store code. For example, store
             ' 12 loads Footer/12.rtf. Without the file, the terms label keeps its designed
             ' content.
@@ -625,19 +625,19 @@ Public Class Affinity
 
                 End If
                 If TaxTypeCount > 2 Then
-                    Dim TaxTypecnt As Integer = TaxTypeCount - 2
+                    Dim ExtraRowCount As Integer = TaxTypeCount - 2
                     Dim Fnam As String = "Tahoma"
                     Dim NeFsize As Integer = 8
                     Dim boldFont As Font = New Font("Tahoma", 8.25, FontStyle.Bold)
 
-                    For j As Integer = 0 To TaxTypecnt - 1
+                    For j As Integer = 0 To ExtraRowCount - 1
                         Dim dr1 As DataRow = dt1.NewRow
                         dr1.Item("Description") = ds4tax.Rows(j).Item("Description")
                         dr1.Item("TaxAmount") = ds4tax.Rows(j).Item("TaxAmount")
                         dt1.Rows.Add(dr1)
                     Next
                     dt1.AcceptChanges()
-                    For k As Integer = 0 To TaxTypecnt - 1
+                    For k As Integer = 0 To ExtraRowCount - 1
                         Dim drn As DataRow = dt1.Rows(k)
                         Dim trp As New XRTableRow
                         trp.Height = 20
