@@ -106,16 +106,11 @@ Public Class Affinity
     End Property
 #End Region
 
-    Private PrintResult As String = "1"
     Private Con As DbConnection
-    Private Cmd As DbCommand
-    Private ParentFolderName As String
     Private PrecisionText As String
     Private ParamTable As Hashtable
     Private DespatchInfo As Fennoren.Shopaid.Data4Sql.DCHeaderOtherInfo
     Private ErrorCheck As String
-    Private testprint As String = ""
-    Private teststorecode As Integer
     ''' <summary>
     ''' Builds the tax or sales-return invoice report for one bill. The bill is identified by the
     ''' store code, series, number and date set on this instance. It loads the bill, its lines, the
@@ -125,7 +120,6 @@ Public Class Affinity
     ''' </summary>
     Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IBillPrint.CreatePrint
 
-        Dim CD As XmlDocument = New XmlDocument()
         Try
             ' ErrorCheck holds the last step marker reached. The outer Catch puts it in the
             ' message to show how far the method got.
@@ -140,7 +134,6 @@ Public Class Affinity
             Dim XRReportClass As AffinityBill4WS = New AffinityBill4WS()
             ErrorCheck = "3"
             ParamTable = New Hashtable
-            StoreCode = Print_StoreCode
             ' These keys are the parameter names passed to the header and detail procedures.
             ParamTable.Add("BDate", Print_TransactionDate)
             ParamTable.Add("BSeries", Print_TransactionSeries)
@@ -149,10 +142,6 @@ Public Class Affinity
 
             Dim InvoiceNo As String
             Dim StoreDocNo As String
-            Dim DespatchDocNo As String = ""
-            Dim BuyerOrdNo As String = ""
-            Dim totaltax As Decimal = 0.0
-            Dim APPTaxAmount As Decimal = 0.0
             Dim GrandTotal As Decimal = 0.0
             Dim Grandtax As Decimal = 0.0
             Dim Quantity As Decimal = 0.0
@@ -233,8 +222,6 @@ Public Class Affinity
             Dim ds As New DataSet("Products")
             ds.ReadXml(srproduct)
             ErrorCheck = "13"
-            Dim rowcount As Double
-            rowcount = ds.Tables(0).Rows.Count
             Dim sno As Integer
             Dim childsno As Integer
             ' Non-billed rows take their parent's number plus a running suffix, so they must come
@@ -289,8 +276,6 @@ Public Class Affinity
                 XRReportClass.XrTableCell5.Text = "Invoice No"
                 XRReportClass.XrTableCell7.Text = "Date"
             End If
-            Dim StorebrandName As String
-            Dim xelnl As XmlNode
             ' The brand name falls back to the store name when it is absent or blank. The footer
             ' store name at the end uses the same rule.
             If xelStoreDet.Attributes("StoreBrandName") Is Nothing OrElse Trim(xelStoreDet.Attributes("StoreBrandName").Value) = "" Then
@@ -534,7 +519,6 @@ Public Class Affinity
             XRReportClass.CellTotalwitoTax.Text = strTotalwithoutvat
             ErrorCheck = "65"
             XRReportClass.CellTotalwitoTax.Text = (String.Format("{0:F2}", strTotalwithoutvat))
-            XRReportClass.CellTotalwitoTax.Text = (String.Format("{0:F2}", strTotalwithoutvat))
             ErrorCheck = "66"
             If XELBillHead.Attributes("DiscountAmount") Is Nothing OrElse _
            Trim(XELBillHead.Attributes("DiscountAmount").Value) = "" Then
@@ -626,9 +610,6 @@ Public Class Affinity
                 End If
                 If TaxTypeCount > 2 Then
                     Dim ExtraRowCount As Integer = TaxTypeCount - 2
-                    Dim Fnam As String = "Tahoma"
-                    Dim NeFsize As Integer = 8
-                    Dim boldFont As Font = New Font("Tahoma", 8.25, FontStyle.Bold)
 
                     For j As Integer = 0 To ExtraRowCount - 1
                         Dim dr1 As DataRow = dt1.NewRow
